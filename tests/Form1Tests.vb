@@ -76,13 +76,16 @@ Public Class Form1Tests
                                     Next
                                 End Sub
         Answer.Start()
-        Form.TxtL.Text = "4000" : Form.TxtB.Text = "три" : Form.TxtH.Text = "2700"
-        Form.TxtND.Text = "1" : Form.TxtBD.Text = "900" : Form.TxtHD.Text = "2000"
-        Form.ButtonRun.PerformClick()
-        Assert.Equal("0 кв. м", Form.LabelPol.Text)
-        Form.TxtB.Text = "3000" : Form.TxtNO.Text = "x"
-        Form.ButtonRun.PerformClick()
-        Answer.Stop()
+        Try
+            Form.TxtL.Text = "4000" : Form.TxtB.Text = "три" : Form.TxtH.Text = "2700"
+            Form.TxtND.Text = "1" : Form.TxtBD.Text = "900" : Form.TxtHD.Text = "2000"
+            Form.ButtonRun.PerformClick()
+            Assert.Equal("0 кв. м", Form.LabelPol.Text)
+            Form.TxtB.Text = "3000" : Form.TxtNO.Text = "x"
+            Form.ButtonRun.PerformClick()
+        Finally
+            Answer.Dispose()
+        End Try
         Assert.Equal({"Исправьте неверно введенное число!", "Исправьте неверно введенное число!"}, Captions)
         Assert.Equal("36 кв. м", Form.LabelStena.Text)
     End Sub
