@@ -28,9 +28,9 @@ Public Class Form1
             BP = TxtBP.Text
             HP = TxtHP.Text
         Catch ex As Exception
-            ' The calculation still runs after this message, and fields not yet converted stay
-            ' zero.
+            ' The calculation stops after this message, so no area is worked out from a bad field.
             MessageBox.Show("Правильно вводите размеры!", "Исправьте неверно введенное число!")
+            Exit Sub
 
         End Try
         Try
@@ -42,6 +42,7 @@ Public Class Form1
         Catch ex As Exception
 
             MessageBox.Show("Правильно вводите количество!", "Исправьте неверно введенное число!")
+            Exit Sub
 
         End Try
         Try
@@ -59,6 +60,7 @@ Public Class Form1
         Catch ex As Exception
 
             MessageBox.Show("Правильно вводите размеры!", "Исправьте неверно введенное число!")
+            Exit Sub
 
         End Try
         Dim SD, SO, SP As Single

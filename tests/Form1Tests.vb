@@ -65,7 +65,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub BadNumberIsReportedAndTheCalculationGoesOnWithTheRestAtZero()
+    Public Sub BadNumberIsReportedAndNoAreaIsShown()
         ' The MessageBox is modal: a timer on this thread answers it while it is open.
         Dim Captions As New List(Of String)
         Dim Answer As New Timer With {.Interval = 100}
@@ -80,13 +80,18 @@ Public Class Form1Tests
             Form.TxtL.Text = "4000" : Form.TxtB.Text = "три" : Form.TxtH.Text = "2700"
             Form.TxtND.Text = "1" : Form.TxtBD.Text = "900" : Form.TxtHD.Text = "2000"
             Form.ButtonRun.PerformClick()
-            Assert.Equal("0 кв. м", Form.LabelPol.Text)
             Form.TxtB.Text = "3000" : Form.TxtNO.Text = "x"
+            Form.ButtonRun.PerformClick()
+            Form.TxtNO.Text = "0" : Form.TxtH.Text = ""
+            Form.ButtonRun.PerformClick()
+            Assert.Equal("", Form.LabelStena.Text)
+            Assert.Equal("", Form.LabelPol.Text)
+            Form.TxtH.Text = "2700"
             Form.ButtonRun.PerformClick()
         Finally
             Answer.Dispose()
         End Try
-        Assert.Equal({"Исправьте неверно введенное число!", "Исправьте неверно введенное число!"}, Captions)
+        Assert.Equal(Enumerable.Repeat("Исправьте неверно введенное число!", 3), Captions)
         Assert.Equal("36 кв. м", Form.LabelStena.Text)
     End Sub
 
