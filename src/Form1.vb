@@ -11,7 +11,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtL.TextChanged
+    Private Sub TxtL_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtL.TextChanged
 
     End Sub
 
